@@ -539,3 +539,76 @@ Public Class AuthSoapHd3
         End Set
     End Property
 End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Card
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Guthaben
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Guthaben_ListArray
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Guthaben_Multi
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Guthaben_MultiExpiry
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_PointBalance
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Class CU_Purchase
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="https://cardservice.example")>  _
+Public Enum PointsCase
+    
+    '''<remarks/>
+    Add
+End Enum

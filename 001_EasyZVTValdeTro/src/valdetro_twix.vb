@@ -2078,3 +2078,115 @@ Public Class CU_Pay_Voucher
         End Set
     End Property
 End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_BusinessSector
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_CampaignAdditional
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_CampaignImages
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_CampaignTerminals
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_Partner_Branch
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_Partner_Category
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_Partner_Discount
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_PartnerShort
+    
+    Private companyIDField As Integer
+    
+    Public Property CompanyID() As Integer
+        Get
+            Return Me.companyIDField
+        End Get
+        Set
+            Me.companyIDField = value
+        End Set
+    End Property
+End Class
+
+'''<remarks/>
+<System.SerializableAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Class CU_User_Data
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Enum CU_CampaignTypes
+    
+    '''<remarks/>
+    Coupon
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="https://rewards.vendor.example")>  _
+Public Enum DataType
+    
+    '''<remarks/>
+    Text
+End Enum
