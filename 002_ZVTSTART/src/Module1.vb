@@ -51,6 +51,14 @@ Module Module1
         SplitQuotesSpaces1 = StrArr
     End Function
 
+    ' Mono keeps an open key's values in memory and writes them back on Close, so a value that
+    ' the payment program sets is read through a freshly opened key.
+    Private Function ZVTValue(ByVal name As String) As Object
+        Using kserver As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\" & "TALNORIX" & "\ZVT")
+            Return kserver.GetValue(name)
+        End Using
+    End Function
+
     Sub Main()
 
         Try
@@ -181,7 +189,7 @@ Module Module1
                 ElseIf Len(CommandLine) > 13 And Left(CommandLine, 13).ToLower = "kartegueltig=" Then
                     kserver.SetValue("Kartegueltig", Mid(CommandLine, 14), RegistryValueKind.String)
                 ElseIf Len(CommandLine) > 9 And Left(CommandLine, 9).ToLower = "kartecvc=" Then
-                    kserver.SetValue("KarteCVC", Mid(CommandLine, 9, 4), RegistryValueKind.String)
+                    kserver.SetValue("KarteCVC", Mid(CommandLine, 10, 4), RegistryValueKind.String)
                 ElseIf Len(CommandLine) > 6 And Left(CommandLine, 6).ToLower = "alter=" Then
                     kserver.SetValue("Alter", Int(Mid(CommandLine, 7)), RegistryValueKind.DWord)
                 ElseIf Len(CommandLine) > 20 And Left(CommandLine, 20).ToLower = "reservierungbelegnr=" Then
@@ -209,15 +217,16 @@ Module Module1
             Dim prcST As Process
             If Len(ServerFile) > 1 Then
                 kserver.SetValue("Aktiv", 1, RegistryValueKind.DWord)
+                kserver.Close()
                 prcST = Process.Start(ServerFile)
                 System.Threading.Thread.Sleep(5000)
-                While kserver.GetValue("Aktiv") = 1
+                While ZVTValue("Aktiv") = 1
                     System.Threading.Thread.Sleep(500)
                 End While
             End If
 
-            Environment.ExitCode = kserver.GetValue("Ergebnis")
             kserver.Close()
+            Environment.ExitCode = ZVTValue("Ergebnis")
         Catch ex As Exception
 
             Dim errFile As String = "zvtstarterror.log"
