@@ -41,27 +41,33 @@ Module Program
         Dim auth As AuthSoapHd3 = Nothing
         If header IsNot Nothing Then auth = New XmlSerializer(GetType(AuthSoapHd3)).Deserialize(New XmlNodeReader(header))
 
+        Dim signedIn As Boolean = auth IsNot Nothing AndAlso auth.provider = provider AndAlso auth.password = password
+        Dim method As MethodInfo = GetType(CU_WebAPI).GetMethod(operation.LocalName)
+        Dim answer As Object = Nothing
+        If signedIn Then
+            Dim values As Object() = SerializersOf(method)(0).Deserialize(New XmlNodeReader(operation))
+            Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+            For Each parameter As ParameterInfo In method.GetParameters()
+                parameters(parameter.Name) = values(parameter.Position)
+            Next
+            Console.WriteLine(method.Name & " " & String.Join(" ", parameters.Select(Function(p) p.Key & "=" & Describe(p.Value))))
+            answer = Reply(method, parameters)
+        Else
+            Console.WriteLine(operation.LocalName & " refused: sign-in failed")
+            context.Response.StatusCode = 500
+        End If
+
         context.Response.ContentType = "text/xml; charset=utf-8"
         Using writer As XmlWriter = XmlWriter.Create(context.Response.OutputStream, New XmlWriterSettings With {.Encoding = New Text.UTF8Encoding(False)})
             writer.WriteStartElement("soap", "Envelope", SoapNamespace)
             writer.WriteStartElement("soap", "Body", SoapNamespace)
-            If auth Is Nothing OrElse auth.provider <> provider OrElse auth.password <> password Then
-                Console.WriteLine(operation.LocalName & " refused: sign-in failed")
-                context.Response.StatusCode = 500
+            If signedIn Then
+                SerializersOf(method)(1).Serialize(writer, New Object() {answer})
+            Else
                 writer.WriteStartElement("soap", "Fault", SoapNamespace)
                 writer.WriteElementString("faultcode", "soap:Client")
                 writer.WriteElementString("faultstring", "Sign-in refused: unknown provider or wrong password")
                 writer.WriteEndElement()
-            Else
-                Dim method As MethodInfo = GetType(CU_WebAPI).GetMethod(operation.LocalName)
-                Dim serializer As XmlSerializer() = SerializersOf(method)
-                Dim values As Object() = serializer(0).Deserialize(New XmlNodeReader(operation))
-                Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-                For Each parameter As ParameterInfo In method.GetParameters()
-                    parameters(parameter.Name) = values(parameter.Position)
-                Next
-                Console.WriteLine(method.Name & " " & String.Join(" ", parameters.Select(Function(p) p.Key & "=" & Describe(p.Value))))
-                serializer(1).Serialize(writer, New Object() {Reply(method, parameters)})
             End If
             writer.WriteEndElement()
             writer.WriteEndElement()
@@ -77,13 +83,17 @@ Module Program
         If Not serializers.ContainsKey(method.Name) Then
             Dim binding As Web.Services.WebServiceBindingAttribute = GetType(CU_WebAPI).GetCustomAttribute(Of Web.Services.WebServiceBindingAttribute)()
             Dim soap As Web.Services.Protocols.SoapDocumentMethodAttribute = method.GetCustomAttribute(Of Web.Services.Protocols.SoapDocumentMethodAttribute)()
-            Dim importer As New XmlReflectionImporter(binding.Namespace)
-            importer.IncludeTypes(GetType(CU_WebAPI))
             Dim inputs As XmlReflectionMember() = method.GetParameters().Select(Function(p) New XmlReflectionMember With {.MemberName = p.Name, .MemberType = p.ParameterType, .XmlAttributes = New XmlAttributes(p)}).ToArray()
             Dim output As New XmlReflectionMember With {.MemberName = method.Name & "Result", .MemberType = method.ReturnType, .XmlAttributes = New XmlAttributes(method.ReturnTypeCustomAttributes)}
-            serializers(method.Name) = XmlSerializer.FromMappings({
-                importer.ImportMembersMapping(method.Name, soap.RequestNamespace, inputs, True),
-                importer.ImportMembersMapping(method.Name & "Response", soap.ResponseNamespace, {output}, True)})
+            ' One importer a mapping: Mono's serializer fails on two mappings of one importer that share a type.
+            Dim importer As Func(Of XmlReflectionImporter) = Function()
+                                                              Dim fresh As New XmlReflectionImporter(binding.Namespace)
+                                                              fresh.IncludeTypes(GetType(CU_WebAPI))
+                                                              Return fresh
+                                                          End Function
+            serializers(method.Name) = {
+                XmlSerializer.FromMappings({importer().ImportMembersMapping(method.Name, soap.RequestNamespace, inputs, True)})(0),
+                XmlSerializer.FromMappings({importer().ImportMembersMapping(method.Name & "Response", soap.ResponseNamespace, {output}, True)})(0)}
         End If
         Return serializers(method.Name)
     End Function
