@@ -23,6 +23,15 @@ Module Vouchers
         lastChanges(cardID) = Now
     End Sub
 
+    ''' <summary>
+    ''' Takes cents off a card; False, with nothing taken, when the card holds less.
+    ''' </summary>
+    Private Function Take(cardID As String, cents As Integer) As Boolean
+        If cents > BalanceOf(cardID) Then Return False
+        Change(cardID, -cents)
+        Return True
+    End Function
+
     Private Function Cents(euros As Decimal) As Integer
         Return CInt(euros * 100)
     End Function
@@ -41,18 +50,16 @@ Module Vouchers
     End Function
 
     Public Function Consume(cardID As String, value As Integer) As CU_Consume
-        If value > BalanceOf(cardID) Then Return New CU_Consume With {.status = "ERROR", .error = "Insufficient balance: " & BalanceOf(cardID)}
-        Change(cardID, -value)
+        If Not Take(cardID, value) Then Return New CU_Consume With {.status = "ERROR", .error = "Insufficient balance: " & BalanceOf(cardID)}
         Return New CU_Consume With {.status = "OK", .Date = Now.ToString("s"), .receipt = CStr(value), .message = CStr(BalanceOf(cardID))}
     End Function
 
     Public Function Consume(r As CU_Consume_VoucherRequest) As CU_Consume_Voucher_Response
         Dim reply As New CU_Consume_Voucher_Response With {.RequestID = r.RequestId, .TransactionId = r.TransactionID, .DateTime = Now}
-        If r.AmountCent > BalanceOf(r.CardID) Then
+        If Not Take(r.CardID, r.AmountCent) Then
             reply.Status = "ERROR"
             reply.Error = "Insufficient balance: " & BalanceOf(r.CardID)
         Else
-            Change(r.CardID, -r.AmountCent)
             reply.Status = "OK"
             reply.ConsumedAmountCent = r.AmountCent
             reply.Message = CStr(BalanceOf(r.CardID))
@@ -62,11 +69,8 @@ Module Vouchers
 
     Public Function Authorize(cardID As String, amount As Decimal, transactionID As String, terminalGroup As String, authorizeNonSufficientFunds As Boolean) As CU_Authorize_Voucher_Refactored
         Dim held As Integer = Cents(amount)
-        If held > BalanceOf(cardID) Then
-            If Not authorizeNonSufficientFunds Then Return New CU_Authorize_Voucher_Refactored With {.CardID = cardID, .transactionID = transactionID, .status = "ERROR", .error = "Insufficient balance", .availBalance = Euros(BalanceOf(cardID))}
-            held = BalanceOf(cardID)
-        End If
-        Change(cardID, -held)
+        If authorizeNonSufficientFunds Then held = Math.Min(held, BalanceOf(cardID))
+        If Not Take(cardID, held) Then Return New CU_Authorize_Voucher_Refactored With {.CardID = cardID, .transactionID = transactionID, .status = "ERROR", .error = "Insufficient balance", .availBalance = Euros(BalanceOf(cardID))}
         transactions(transactionID) = New Transaction With {.CardID = cardID, .Held = held}
         Return New CU_Authorize_Voucher_Refactored With {.CardID = cardID, .transactionID = transactionID, .terminalGroup = terminalGroup, .currency = "EUR", .transactionDate = Now, .authorizedAmount = Euros(held), .availBalance = Euros(BalanceOf(cardID)), .status = "OK"}
     End Function
@@ -85,8 +89,7 @@ Module Vouchers
     End Function
 
     Public Function PayOffline(amount As Decimal, transactionID As String, cardID As String) As CU_Pay_Voucher
-        If Cents(amount) > BalanceOf(cardID) Then Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "ERROR", .Error = "Insufficient balance", .Balance = Euros(BalanceOf(cardID))}
-        Change(cardID, -Cents(amount))
+        If Not Take(cardID, Cents(amount)) Then Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "ERROR", .Error = "Insufficient balance", .Balance = Euros(BalanceOf(cardID))}
         transactions(transactionID) = New Transaction With {.CardID = cardID, .Paid = Cents(amount)}
         Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "OK", .Amount = amount, .Balance = Euros(BalanceOf(cardID))}
     End Function
@@ -98,12 +101,15 @@ Module Vouchers
     Public Function Reverse(amount As Decimal?, transactionID As String) As CU_Pay_Authorized_Voucher_Reversal
         If Not transactions.ContainsKey(transactionID) Then Return New CU_Pay_Authorized_Voucher_Reversal With {.TransactionId = transactionID, .Status = "ERROR", .Error = "Unknown transaction"}
         Dim t As Transaction = transactions(transactionID)
-        Dim refund As Integer = If(amount.HasValue, Cents(amount.Value), t.Paid)
-        If refund > t.Paid Then Return New CU_Pay_Authorized_Voucher_Reversal With {.TransactionId = transactionID, .Status = "ERROR", .Error = "More than paid: " & Euros(t.Paid), .BalanceEuroNew = Euros(BalanceOf(t.CardID))}
-        If Not amount.HasValue Then refund += t.Held
+        Dim refund As Integer = If(amount.HasValue, Cents(amount.Value), t.Paid + t.Held)
+        If amount.HasValue AndAlso refund > t.Paid Then Return New CU_Pay_Authorized_Voucher_Reversal With {.TransactionId = transactionID, .Status = "ERROR", .Error = "More than paid: " & Euros(t.Paid), .BalanceEuroNew = Euros(BalanceOf(t.CardID))}
         Change(t.CardID, refund)
-        t.Paid -= Math.Min(refund, t.Paid)
-        t.Held = 0
+        If amount.HasValue Then
+            t.Paid -= refund
+        Else
+            t.Paid = 0
+            t.Held = 0
+        End If
         Return New CU_Pay_Authorized_Voucher_Reversal With {.TransactionId = transactionID, .Status = "OK", .AmountEuroRefunded = Euros(refund), .BalanceEuroNew = Euros(BalanceOf(t.CardID))}
     End Function
 
