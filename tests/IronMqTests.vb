@@ -1,4 +1,3 @@
-
 Public Class IronMqFixture
     Inherits StandIn
 

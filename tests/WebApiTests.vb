@@ -1,5 +1,3 @@
-Imports EasyZVT.ValdeTro
-
 Public Class LoyaltyServiceFixture
     Inherits StandIn
 
