@@ -51,8 +51,9 @@ Module Program
                 reader.ReadBlock(body, 0, body.Length)
                 Dim status As Integer = 200
                 Dim answer As JObject = Handle(request(0), request(1), If(headers.ContainsKey("Authorization"), headers("Authorization"), ""), New String(body), status)
-                Console.WriteLine(request(0) & " " & request(1) & " " & New String(body) & " -> " & status & " " & answer.ToString(Newtonsoft.Json.Formatting.None))
-                Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(answer.ToString(Newtonsoft.Json.Formatting.None))
+                Dim json As String = answer.ToString(Newtonsoft.Json.Formatting.None)
+                Console.WriteLine(request(0) & " " & request(1) & " " & New String(body) & " -> " & status & " " & json)
+                Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(json)
                 Dim head As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf & "Content-Type: application/json" & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
                 tls.Write(head, 0, head.Length)
                 tls.Write(bytes, 0, bytes.Length)
@@ -76,10 +77,11 @@ Module Program
             Return New JObject(New JProperty("msg", "Invalid project/token combination"))
         End If
         Dim request As JObject = If(body = "", New JObject(), JObject.Parse(body))
+        Dim queue As List(Of Message)
         SyncLock queues
             If Not queues.ContainsKey(parts(5)) Then queues(parts(5)) = New List(Of Message)
+            queue = queues(parts(5))
         End SyncLock
-        Dim queue As List(Of Message) = queues(parts(5))
 
         If method = "POST" AndAlso parts(6) = "messages" AndAlso parts.Length = 7 Then
             Dim ids As New JArray()
