@@ -9,11 +9,20 @@ Public Class StandIn
     Public ReadOnly Output As New Concurrent.ConcurrentQueue(Of String)
 
     Public Sub New(program As String, arguments As String)
-        running = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program) & """ " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim start As ProcessStartInfo = MonoStart(program, arguments)
+        start.RedirectStandardOutput = True
+        running = Process.Start(start)
         AddHandler running.OutputDataReceived, Sub(sender, e) If e.Data IsNot Nothing Then Output.Enqueue(e.Data)
         running.BeginOutputReadLine()
         Assert.True(SpinWait.SpinUntil(Function() Output.Any(Function(line) line.Contains("listening")), 30000), program & " did not start")
     End Sub
+
+    ''' <summary>
+    ''' How a program of the test output folder is started under Mono.
+    ''' </summary>
+    Public Shared Function MonoStart(program As String, arguments As String) As ProcessStartInfo
+        Return New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program) & """ " & arguments) With {.UseShellExecute = False}
+    End Function
 
     ''' <summary>
     ''' A file of the repository, found above the test output folder.

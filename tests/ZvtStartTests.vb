@@ -8,7 +8,8 @@ Public Class ZvtStartTests
     Private ReadOnly zvtKey As String = Path.Combine(home, ".mono", "registry", "CurrentUser", "software", "talnorix", "zvt", "values.xml")
 
     Private Function Run(program As String, arguments As String) As Integer
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program) & """ " & arguments) With {.UseShellExecute = False, .WorkingDirectory = home}
+        Dim start As ProcessStartInfo = StandIn.MonoStart(program, arguments)
+        start.WorkingDirectory = home
         start.EnvironmentVariables("HOME") = home
         Using running As Process = Process.Start(start)
             Dim ended As Boolean = running.WaitForExit(60000)

@@ -11,6 +11,7 @@ Module Program
     Private provider As String
     Private password As String
     Private ReadOnly serializers As New Dictionary(Of String, XmlSerializer())
+    Private ReadOnly headerSerializer As New XmlSerializer(GetType(AuthSoapHd3))
 
     Sub Main(args As String())
         provider = args(0)
@@ -39,7 +40,7 @@ Module Program
         Dim operation As XmlNode = request.SelectSingleNode("/soap:Envelope/soap:Body/*", names)
         Dim header As XmlNode = request.SelectSingleNode("/soap:Envelope/soap:Header/*[local-name()='AuthSoapHd3']", names)
         Dim auth As AuthSoapHd3 = Nothing
-        If header IsNot Nothing Then auth = New XmlSerializer(GetType(AuthSoapHd3)).Deserialize(New XmlNodeReader(header))
+        If header IsNot Nothing Then auth = headerSerializer.Deserialize(New XmlNodeReader(header))
 
         Dim signedIn As Boolean = auth IsNot Nothing AndAlso auth.provider = provider AndAlso auth.password = password
         Dim method As MethodInfo = GetType(CU_WebAPI).GetMethod(operation.LocalName)

@@ -81,9 +81,10 @@ Module Vouchers
     Public Function PayAuthorized(amount As Decimal, transactionID As String) As CU_Pay_Voucher
         If Not transactions.ContainsKey(transactionID) Then Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "ERROR", .Error = "Unknown transaction"}
         Dim t As Transaction = transactions(transactionID)
-        If Cents(amount) > t.Held Then Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "ERROR", .Error = "More than authorized: " & Euros(t.Held), .Balance = Euros(BalanceOf(t.CardID))}
-        Change(t.CardID, t.Held - Cents(amount))
-        t.Paid += Cents(amount)
+        Dim paid As Integer = Cents(amount)
+        If paid > t.Held Then Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "ERROR", .Error = "More than authorized: " & Euros(t.Held), .Balance = Euros(BalanceOf(t.CardID))}
+        Change(t.CardID, t.Held - paid)
+        t.Paid += paid
         t.Held = 0
         Return New CU_Pay_Voucher With {.TransactionID = transactionID, .Status = "OK", .Amount = amount, .Balance = Euros(BalanceOf(t.CardID))}
     End Function
