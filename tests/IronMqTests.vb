@@ -31,7 +31,10 @@ Public Class IronMqTests
 
     <Fact>
     Public Sub GetMessageReservesThePostedMessageAndNothingWhenTheQueueIsEmpty()
-        Assert.Null(fixture.Client().getMessage(queue, 60, 0))
+        ' Polling the empty queue again and again leaves the client's connections free for the next call.
+        For poll As Integer = 1 To 3
+            Assert.Null(fixture.Client().getMessage(queue, 60, 0))
+        Next
         Post("order 1")
         Dim message As EasyProxy_Dienst.ironMQ.ironMQmessageIn = fixture.Client().getMessage(queue, 60, 0)
         Assert.Equal("order 1", message.body)

@@ -102,12 +102,17 @@ Public Class ironMQ
             ' Without a body nothing is sent. Both callers always pass serialized JSON.
             If data.Length > 0 Then
 
-                MQ_WebRequest.GetRequestStream().Write(data, 0, data.Length)
+                Dim MQ_RequestStream As Stream = MQ_WebRequest.GetRequestStream()
+                MQ_RequestStream.Write(data, 0, data.Length)
+                MQ_RequestStream.Close()
                 Dim MQ_Response As HttpWebResponse = MQ_WebRequest.GetResponse
 
                 Dim streamReader As New StreamReader(MQ_Response.GetResponseStream())
                 Dim result As String = streamReader.ReadToEnd()
                 Log("MQ request response: " + MQ_Response.StatusCode.ToString + " " + result)
+                ' Closing the reader and the response gives the connection back for the next request.
+                streamReader.Close()
+                MQ_Response.Close()
 
                 Return result
 

@@ -40,23 +40,27 @@ Module Program
             Using tls As New Security.SslStream(client.GetStream())
                 tls.AuthenticateAsServer(certificate, False, Security.Authentication.SslProtocols.Tls12, False)
                 Dim reader As New StreamReader(tls, Text.Encoding.ASCII)
-                Dim request As String() = reader.ReadLine().Split(" "c)
-                Dim headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-                Dim line As String = reader.ReadLine()
-                Do While line <> ""
-                    headers(line.Substring(0, line.IndexOf(":"c))) = line.Substring(line.IndexOf(":"c) + 1).Trim()
-                    line = reader.ReadLine()
+                Dim requestLine As String = reader.ReadLine()
+                ' As the real service does, the connection stays open for the client's next request.
+                Do While requestLine IsNot Nothing
+                    Dim request As String() = requestLine.Split(" "c)
+                    Dim headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                    Dim line As String = reader.ReadLine()
+                    Do While line <> ""
+                        headers(line.Substring(0, line.IndexOf(":"c))) = line.Substring(line.IndexOf(":"c) + 1).Trim()
+                        line = reader.ReadLine()
+                    Loop
+                    Dim body(If(headers.ContainsKey("Content-Length"), CInt(headers("Content-Length")), 0) - 1) As Char
+                    reader.ReadBlock(body, 0, body.Length)
+                    Dim status As Integer = 200
+                    Dim answer As JObject = Handle(request(0), request(1), If(headers.ContainsKey("Authorization"), headers("Authorization"), ""), New String(body), status)
+                    Dim json As String = answer.ToString(Newtonsoft.Json.Formatting.None)
+                    Console.WriteLine(request(0) & " " & request(1) & " " & New String(body) & " -> " & status & " " & json)
+                    Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(json)
+                    Dim head As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf & "Content-Type: application/json" & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & vbCrLf)
+                    tls.Write(head.Concat(bytes).ToArray(), 0, head.Length + bytes.Length)
+                    requestLine = reader.ReadLine()
                 Loop
-                Dim body(If(headers.ContainsKey("Content-Length"), CInt(headers("Content-Length")), 0) - 1) As Char
-                reader.ReadBlock(body, 0, body.Length)
-                Dim status As Integer = 200
-                Dim answer As JObject = Handle(request(0), request(1), If(headers.ContainsKey("Authorization"), headers("Authorization"), ""), New String(body), status)
-                Dim json As String = answer.ToString(Newtonsoft.Json.Formatting.None)
-                Console.WriteLine(request(0) & " " & request(1) & " " & New String(body) & " -> " & status & " " & json)
-                Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(json)
-                Dim head As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf & "Content-Type: application/json" & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-                tls.Write(head, 0, head.Length)
-                tls.Write(bytes, 0, bytes.Length)
             End Using
         Catch ex As Exception
             Console.WriteLine("Connection failed: " & ex.Message)
