@@ -49,8 +49,16 @@ Public Class ZvtStartTests
     End Sub
 
     <Fact>
-    Public Sub WithoutTheZvtKeyTheErrorIsAppendedToTheLog()
-        Run("ZVTSTART.exe", "Betrag=5")
+    Public Sub AProgramThatEndsWithoutResettingAktivEndsTheWaitWith999()
+        Directory.CreateDirectory(Path.GetDirectoryName(zvtKey))
+        File.WriteAllText(zvtKey, "<values><value name=""START_UPDATE"" type=""string"">/bin/true</value></values>")
+        Assert.Equal(999 And 255, Run("ZVTSTART.exe", "Betrag=5"))
+        Assert.Equal("int:1", Stored()("Aktiv"))
+    End Sub
+
+    <Fact>
+    Public Sub WithoutTheZvtKeyTheErrorIsAppendedToTheLogAndTheExitCodeIs999()
+        Assert.Equal(999 And 255, Run("ZVTSTART.exe", "Betrag=5"))
         Run("ZVTSTART.exe", "Betrag=5")
         Dim log As String() = File.ReadAllLines(Path.Combine(home, "zvtstarterror.log"))
         Assert.Equal(4, log.Length)

@@ -16,11 +16,12 @@ Module Module1
         If InStr(Str, """") <> 0 Then ' avoid unnecessary proc
             For I = 0 To UBound(StrArr)
                 If InStr(StrArr(I), """") And Not InQuotes Then
-                    If Not KeepQuotes Then StrArr(J) = Replace(StrArr(I), """", "", 1, 1)
+                    StrArr(J) = StrArr(I)
+                    If Not KeepQuotes Then StrArr(J) = Replace(StrArr(J), """", "", 1, 1)
                     'only look at is there second quote after first quote
                     '(in same member) if found then we are done
-                    If InStr(StrArr(J), """") Then
-                        StrArr(J) = Replace(StrArr(J), """", "")
+                    If InStr(InStr(StrArr(I), """") + 1, StrArr(I), """") Then
+                        If Not KeepQuotes Then StrArr(J) = Replace(StrArr(J), """", "")
                         J = J + 1
                     Else
                         InQuotes = True 'we must look for second quote in following members
@@ -45,6 +46,7 @@ Module Module1
                     End If
                 End If
             Next
+            If InQuotes Then J = J + 1 ' a quote left open still ends the last member
             ReDim Preserve StrArr(J - 1)
         End If
         'equavalent to String.Split
@@ -220,7 +222,7 @@ Module Module1
                 kserver.Close()
                 prcST = Process.Start(ServerFile)
                 System.Threading.Thread.Sleep(5000)
-                While ZVTValue("Aktiv") = 1
+                While ZVTValue("Aktiv") = 1 And Not prcST.HasExited
                     System.Threading.Thread.Sleep(500)
                 End While
             End If
@@ -228,6 +230,7 @@ Module Module1
             kserver.Close()
             Environment.ExitCode = ZVTValue("Ergebnis")
         Catch ex As Exception
+            Environment.ExitCode = 999
 
             Dim errFile As String = "zvtstarterror.log"
 
