@@ -15,7 +15,7 @@ Public Class ironMQ
     Const MQ_port As Integer = 443
     Const MQ_Api_Version As String = "3"
 
-    Dim messagesLock As New Object
+    Dim logLock As New Object
 
 
     Sub New(EasyProxyServer As ServerData)
@@ -27,7 +27,7 @@ Public Class ironMQ
     Private Sub Log(ByVal Text As String)
 
         ' Serializes writes from threads sharing this instance so log lines do not interleave.
-        SyncLock messagesLock
+        SyncLock logLock
 
             Dim EventLog As FileStream = Nothing
             Dim EventLogStream As StreamWriter = Nothing
